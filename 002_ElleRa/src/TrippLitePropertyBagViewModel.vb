@@ -2,6 +2,8 @@ Imports System
 Imports System.ComponentModel
 Imports System.ComponentModel.Design
 Imports System.Collections.Concurrent
+Imports DataTools.Interop.TrippLite
+Imports System.Windows
 
 Imports System.Threading.Thread
 
@@ -23,8 +25,11 @@ Namespace ElleRa
         ''' </summary>
         Public Function GetPropertyByCode(c As TrippLiteCodes) As TrippLitePropertyViewModel
             For Each p As TrippLitePropertyViewModel In Me
+                ' The first setting with a matching code wins; later ones with the same code are never
+                ' returned.
                 If (p.Code = c) Then Return p
             Next
+            ' Nothing when no setting has the code, so callers must check.
             Return Nothing
         End Function
         Public Sub New(owner As TrippLiteViewModel)
