@@ -6,7 +6,7 @@ namespace ElleRa
 {
     public class ElleRaPropertyBagViewModel : DependencyCollectionBase<ElleRaPropertyViewModel, ElleRaViewModel>
     {
-		#region Public Methods
+		#region Public Properties
 		/// <summary>
 		/// Always false, so callers may edit the collection.
 		/// </summary>
